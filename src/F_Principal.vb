@@ -108,6 +108,66 @@ Public Class F_Principal
 
 
     End Sub
+    ''' <summary>
+    ''' Lists the full paths of the *.jpg files in Txt_diretorio's folder, in name order, with their
+    ''' count and the last file's name, and selects the last entry so that it is shown. A folder
+    ''' with none, or no folder, gives the single entry "Nenhum Arquivo foi encontrado".
+    ''' </summary>
+    Private Sub Carregalista()
+        Dim arquivos() As String = {}
+        If System.IO.Directory.Exists(Txt_diretorio.Text) Then
+            arquivos = System.IO.Directory.GetFiles(Txt_diretorio.Text, "*.jpg")
+            Array.Sort(arquivos)
+        End If
+
+        Lista_Arquivos.Items.Clear()
+        If arquivos.Length = 0 Then
+            Lista_Arquivos.Items.Add("Nenhum Arquivo foi encontrado")
+            Lb_Nomeimagem.Text = " "
+        Else
+            Lista_Arquivos.Items.AddRange(arquivos)
+            Lb_Nomeimagem.Text = System.IO.Path.GetFileName(arquivos(arquivos.Length - 1))
+        End If
+        Lb_Quant_img.Text = arquivos.Length
+        txt_quant.Text = arquivos.Length
+        Lista_Arquivos.SelectedIndex = Lista_Arquivos.Items.Count - 1
+
+    End Sub
+    ''' <summary>
+    ''' Shows the selected file: the whole picture in Miniatura, and in Img_Principal a 270 x 270
+    ''' block at the picture's own scale, centred on its middle moved by the fractions of its width
+    ''' (btn_esquerda.Text) and height (btn_cima.Text). The file is read into memory, so it is not
+    ''' held open. With no file selected both are cleared.
+    ''' </summary>
+    Private Sub carregaIMG()
+        Img_Principal.Image = Nothing
+        Miniatura.Image = Nothing
+        If Not System.IO.File.Exists(Lista_Arquivos.Text) Then Exit Sub
+
+        Dim imagem As New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Lista_Arquivos.Text)))
+        Dim centro_x As Double = imagem.Width / 2 + btn_esquerda.Text * imagem.Width
+        Dim centro_y As Double = imagem.Height / 2 + btn_cima.Text * imagem.Height
+        Dim bloco As New Bitmap(270, 270)
+        Using g As Graphics = Graphics.FromImage(bloco)
+            g.DrawImage(imagem, New Rectangle(0, 0, 270, 270), New Rectangle(centro_x - 135, centro_y - 135, 270, 270), GraphicsUnit.Pixel)
+        End Using
+        Img_Principal.Image = bloco
+        Miniatura.Image = imagem
+
+    End Sub
+    ''' <summary>
+    ''' Deletes every *.jpg file of Txt_diretorio's folder (Button3 has already asked), then
+    ''' reloads the list.
+    ''' </summary>
+    Private Sub apaga_todos()
+        If System.IO.Directory.Exists(Txt_diretorio.Text) Then
+            For Each arquivo As String In System.IO.Directory.GetFiles(Txt_diretorio.Text, "*.jpg")
+                System.IO.File.Delete(arquivo)
+            Next
+        End If
+        Carregalista()
+
+    End Sub
     Private Sub F_Principal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' VIP is checked in the designer and has AutoCheck off, so the user cannot toggle it. When
         ' it is unchecked, the extra controls are disabled and the one-minute session timer
