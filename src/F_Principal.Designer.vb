@@ -140,7 +140,7 @@ Partial Class F_Principal
         '
         'TP_Informar
         '
-        Me.TP_Informar.BackColor = System.Drawing.Color.Transparent
+        Me.TP_Informar.BackColor = System.Drawing.Color.White
         Me.TP_Informar.IsBalloon = True
         '
         'Lb_Res_Lar
