@@ -261,7 +261,7 @@ Partial Class F_Principal
         '
         Me.Txt_diretorio.BackColor = System.Drawing.Color.Gray
         Me.Txt_diretorio.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Diretorio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Txt_diretorio.ForeColor = System.Drawing.Color.Transparent
+        Me.Txt_diretorio.ForeColor = System.Drawing.Color.White
         Me.Txt_diretorio.Location = New System.Drawing.Point(103, 84)
         Me.Txt_diretorio.MaxLength = 3200
         Me.Txt_diretorio.Name = "Txt_diretorio"
@@ -503,7 +503,7 @@ Partial Class F_Principal
         Me.Txt_angulo.AutoSize = True
         Me.Txt_angulo.BackColor = System.Drawing.Color.Transparent
         Me.Txt_angulo.Font = New System.Drawing.Font("Verdana", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Txt_angulo.ForeColor = System.Drawing.Color.Transparent
+        Me.Txt_angulo.ForeColor = System.Drawing.Color.White
         Me.Txt_angulo.Location = New System.Drawing.Point(24, 82)
         Me.Txt_angulo.Name = "Txt_angulo"
         Me.Txt_angulo.Size = New System.Drawing.Size(46, 23)
@@ -621,7 +621,7 @@ Partial Class F_Principal
         Me.Label6.AutoSize = True
         Me.Label6.BackColor = System.Drawing.Color.Transparent
         Me.Label6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.Transparent
+        Me.Label6.ForeColor = System.Drawing.Color.White
         Me.Label6.Location = New System.Drawing.Point(356, 439)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(48, 13)
@@ -633,7 +633,7 @@ Partial Class F_Principal
         Me.mouse_X.AutoSize = True
         Me.mouse_X.BackColor = System.Drawing.Color.Transparent
         Me.mouse_X.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mouse_X.ForeColor = System.Drawing.Color.Transparent
+        Me.mouse_X.ForeColor = System.Drawing.Color.White
         Me.mouse_X.Location = New System.Drawing.Point(405, 439)
         Me.mouse_X.Name = "mouse_X"
         Me.mouse_X.Size = New System.Drawing.Size(28, 13)
@@ -645,7 +645,7 @@ Partial Class F_Principal
         Me.Label8.AutoSize = True
         Me.Label8.BackColor = System.Drawing.Color.Transparent
         Me.Label8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.ForeColor = System.Drawing.Color.Transparent
+        Me.Label8.ForeColor = System.Drawing.Color.White
         Me.Label8.Location = New System.Drawing.Point(431, 439)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(14, 13)
@@ -657,7 +657,7 @@ Partial Class F_Principal
         Me.Mouse_Y.AutoSize = True
         Me.Mouse_Y.BackColor = System.Drawing.Color.Transparent
         Me.Mouse_Y.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Mouse_Y.ForeColor = System.Drawing.Color.Transparent
+        Me.Mouse_Y.ForeColor = System.Drawing.Color.White
         Me.Mouse_Y.Location = New System.Drawing.Point(443, 439)
         Me.Mouse_Y.Name = "Mouse_Y"
         Me.Mouse_Y.Size = New System.Drawing.Size(28, 13)

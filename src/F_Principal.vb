@@ -136,15 +136,19 @@ Public Class F_Principal
     ''' <summary>
     ''' Shows the selected file: the whole picture in Miniatura, and in Img_Principal a 270 x 270
     ''' block at the picture's own scale, centred on its middle moved by the fractions of its width
-    ''' (btn_esquerda.Text) and height (btn_cima.Text). The file is read into memory, so it is not
-    ''' held open. With no file selected both are cleared.
+    ''' (btn_esquerda.Text) and height (btn_cima.Text). The picture is copied and the file closed,
+    ''' so it is not held open; the copy is 32 bpp, which Mono's PictureBox draws (it draws no 24 bpp
+    ''' JPEG). With no file selected both are cleared.
     ''' </summary>
     Private Sub carregaIMG()
         Img_Principal.Image = Nothing
         Miniatura.Image = Nothing
         If Not System.IO.File.Exists(Lista_Arquivos.Text) Then Exit Sub
 
-        Dim imagem As New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Lista_Arquivos.Text)))
+        Dim imagem As Bitmap
+        Using arquivo As Image = Image.FromFile(Lista_Arquivos.Text)
+            imagem = New Bitmap(arquivo)
+        End Using
         Dim centro_x As Double = imagem.Width / 2 + btn_esquerda.Text * imagem.Width
         Dim centro_y As Double = imagem.Height / 2 + btn_cima.Text * imagem.Height
         Dim bloco As New Bitmap(270, 270)
@@ -194,6 +198,10 @@ Public Class F_Principal
 
         Carregalista()
         carregaIMG()
+        ' Without colour-key transparency (Mono's X11) the overlay Linha takes the picture's mouse.
+        AddHandler Linha.ShapeContainer1.MouseDown, AddressOf Img_Principal_MouseDown
+        AddHandler Linha.ShapeContainer1.MouseMove, AddressOf Img_Principal_MouseMove
+        AddHandler Linha.ShapeContainer1.Click, AddressOf Img_Principal_Click
         Minimiza_Tray.Visible = True
         Minimiza_Tray.BalloonTipText = "Ajude nossa Comunidade a Crescer Faça uma Doação"
         Minimiza_Tray.ShowBalloonTip(500)
