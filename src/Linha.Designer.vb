@@ -71,7 +71,7 @@ Me.Linha_IMG.Y2 = 135
 'Linha
 '
 Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
-Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
 Me.BackColor = System.Drawing.Color.DimGray
 Me.ClientSize = New System.Drawing.Size(270, 270)
 Me.Controls.Add(Me.ShapeContainer1)
