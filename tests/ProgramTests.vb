@@ -58,6 +58,9 @@ Public Class ProgramTests
 
         Assert.Equal(New Point(left + 30, top + 20), Main.Location)
         Assert.Equal(New Point(Main.Left + 14, Main.Top + 121), Overlay.Location)
+        Dim closeImage As Image = Main.Btn_Fecha2.Image
+        Raise(Main.Btn_Fecha2, "OnMouseEnter")
+        Assert.NotSame(closeImage, Main.Btn_Fecha2.Image)
         Raise(Main.Btn_Fecha2, "OnClick")
         Assert.False(window.Visible)
     End Sub
