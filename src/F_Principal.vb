@@ -54,6 +54,7 @@ Public Class F_Principal
     End Sub
     Private Sub btn_fecha_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.Click
 
+        Minimiza_Tray.Visible = False
         Application.ExitThread()
 
     End Sub
@@ -799,6 +800,7 @@ Public Class F_Principal
                                             ' reason. Exiting the thread closes all forms on it.
                                             Timer_tempo.Enabled = False
                                             MsgBox("O Programa será encerrado, para poder usar sem limites faça uma doação e Seja VIP", MsgBoxStyle.Exclamation, "Tempo Expirado")
+                                            Minimiza_Tray.Visible = False
                                             Application.ExitThread()
                                         End If
                                     End If
@@ -828,6 +830,7 @@ Public Class F_Principal
 
         Select Case MsgBox("Deseja Realmente sair do Programa", MsgBoxStyle.YesNo, "Confirmação")
             Case MsgBoxResult.Yes
+                Minimiza_Tray.Visible = False
                 Application.ExitThread()
         End Select
 

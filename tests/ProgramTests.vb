@@ -63,6 +63,7 @@ Public Class ProgramTests
         Assert.NotSame(closeImage, Main.Btn_Fecha2.Image)
         Raise(Main.Btn_Fecha2, "OnClick")
         Assert.False(window.Visible)
+        Assert.False(window.Minimiza_Tray.Visible)
     End Sub
 
     <Fact>
@@ -85,6 +86,7 @@ Public Class ProgramTests
         Answer = DialogResult.Yes
         Main.EncerrarPrograma.PerformClick()
         Assert.False(window.Visible)
+        Assert.False(window.Minimiza_Tray.Visible)
     End Sub
 
     <Fact>
@@ -137,6 +139,7 @@ Public Class ProgramTests
         Raise(Main.Timer_tempo, "OnTick")
         Assert.StartsWith("O Programa será encerrado", Boxes.Last())
         Assert.False(window.Visible)
+        Assert.False(window.Minimiza_Tray.Visible)
     End Sub
 
 End Class
