@@ -103,8 +103,10 @@ Public Class F_Principal
         ' image.
         If Lista_Arquivos.Text = "Nenhum Arquivo foi encontrado" Then
         Else
-            Lb_Res_Lar.Text = System.Drawing.Image.FromFile(Lista_Arquivos.Text).Width
-            Lb_Res_Alt.Text = System.Drawing.Image.FromFile(Lista_Arquivos.Text).Height
+            Using imagem As Image = System.Drawing.Image.FromFile(Lista_Arquivos.Text)
+                Lb_Res_Lar.Text = imagem.Width
+                Lb_Res_Alt.Text = imagem.Height
+            End Using
         End If
 
 
@@ -671,9 +673,9 @@ Public Class F_Principal
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ProcuraPasta.ShowNewFolderButton = False
-        ' VB's And evaluates both sides, so ShowDialog runs even when SelectedPath is empty.
-        ' Cancelling the dialog also shows the error box.
-        If ProcuraPasta.SelectedPath <> "" And ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        ' The dialog runs first, so the path it returns is the one checked. Cancelling the dialog
+        ' shows the error box.
+        If ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK And ProcuraPasta.SelectedPath <> "" Then
 
             Txt_diretorio.Text = ProcuraPasta.SelectedPath
             Carregalista()
@@ -688,7 +690,7 @@ Public Class F_Principal
     ''' </summary>
     Private Sub Txt_diretorio_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_diretorio.KeyPress
         ProcuraPasta.ShowNewFolderButton = False
-        If ProcuraPasta.SelectedPath <> "" And ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK And ProcuraPasta.SelectedPath <> "" Then
 
             Txt_diretorio.Text = ProcuraPasta.SelectedPath
             Carregalista()
@@ -700,7 +702,7 @@ Public Class F_Principal
     End Sub
     Private Sub Txt_diretorio_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Txt_diretorio.MouseClick
         ProcuraPasta.ShowNewFolderButton = False
-        If ProcuraPasta.SelectedPath <> "" And ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If ProcuraPasta.ShowDialog() = Windows.Forms.DialogResult.OK And ProcuraPasta.SelectedPath <> "" Then
 
             Txt_diretorio.Text = ProcuraPasta.SelectedPath
             Carregalista()
