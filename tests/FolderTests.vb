@@ -11,15 +11,22 @@ Public Class FolderTests
     End Function
 
     <Fact>
-    Public Sub Button10_chooses_the_folder_saves_and_lists_it_and_a_cancel_says_so()
+    Public Sub Button10_a_key_or_a_click_in_the_box_chooses_the_folder_saves_and_lists_it_and_a_cancel_says_so()
         Jpeg("a.jpg", 40, 30)
         Start()
-        Main.ProcuraPasta.SelectedPath = Folder
-        Main.Button10.PerformClick()
+        Chosen = Folder
+        For Each choose As Action In {Sub() Main.Button10.PerformClick(),
+                                      Sub() Raise(Main.Txt_diretorio, "OnKeyPress", New KeyPressEventArgs("c"c)),
+                                      Sub() Raise(Main.Txt_diretorio, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))}
+            ' The dialog starts with no folder; Chosen is picked in it.
+            Main.ProcuraPasta.SelectedPath = ""
+            Main.Txt_diretorio.Text = ""
+            choose()
 
-        Assert.Equal(Folder, Main.Txt_diretorio.Text)
-        Assert.Equal(Folder, MySettings.Default.Diretorio)
-        Assert.Equal({InFolder("a.jpg")}, Listed())
+            Assert.Equal(Folder, Main.Txt_diretorio.Text)
+            Assert.Equal(Folder, MySettings.Default.Diretorio)
+            Assert.Equal({InFolder("a.jpg")}, Listed())
+        Next
 
         Answer = DialogResult.Cancel
         Main.Button10.PerformClick()

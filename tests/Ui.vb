@@ -9,6 +9,8 @@ Public MustInherit Class Ui
     Protected Answer As DialogResult = DialogResult.OK
     ''' <summary>The text of each box the program showed, in order.</summary>
     Protected ReadOnly Boxes As New List(Of String)
+    ''' <summary>The folder picked in the folder dialog before it is answered, when a test sets one.</summary>
+    Protected Chosen As String
     ''' <summary>A folder of the test's own, where the program's images go.</summary>
     Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
 
@@ -76,6 +78,7 @@ Public MustInherit Class Ui
                 AddHandler box.VisibleChanged, Sub() answered.Remove(box)
                 Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Boxes.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
+                If Chosen IsNot Nothing Then Main.ProcuraPasta.SelectedPath = Chosen
                 box.DialogResult = Answer
             End If
         Next
