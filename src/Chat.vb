@@ -44,11 +44,11 @@ Public Class Chat
         btn_minimiza2.Image = My.Resources.Resources.barra_minimiza
     End Sub
 
-    Private Sub btn_fecha_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover, Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover
+    Private Sub btn_fecha_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover
         Btn_Fecha2.Image = My.Resources.Resources.barra_fecha2
     End Sub
 
-    Private Sub btn_fecha_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseLeave, Btn_Fecha2.MouseLeave
+    Private Sub btn_fecha_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseLeave
         Btn_Fecha2.Image = My.Resources.Resources.barra_fecha
     End Sub
 

@@ -42,12 +42,12 @@ Public Class F_Principal
 
     End Sub
 
-    Private Sub btn_fecha_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover, Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover
+    Private Sub btn_fecha_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseEnter, Btn_Fecha2.MouseHover
 
         Btn_Fecha2.Image = My.Resources.barra_fecha2
 
     End Sub
-    Private Sub btn_fecha_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseLeave, Btn_Fecha2.MouseLeave
+    Private Sub btn_fecha_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Fecha2.MouseLeave
 
         Btn_Fecha2.Image = My.Resources.barra_fecha
 
