@@ -228,7 +228,6 @@ Public Class F_Principal
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim cor As New ColorDialog
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Button1.BackColor = ColorDialog1.Color
@@ -236,7 +235,6 @@ Public Class F_Principal
         End If
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim cor As New ColorDialog
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
 
@@ -284,11 +282,9 @@ Public Class F_Principal
             PB_Atualiza.Style = ProgressBarStyle.Marquee
             PB_Atualiza.Visible = True
             Label18.Visible = False
-            Dim path, objectarq As String
+            Dim objectarq As String
             Dim cont As Integer = 0
-            path = Txt_diretorio.Text
-            cont = 0
-            For Each objectarq In System.IO.Directory.GetFiles(path, "*.jpg")
+            For Each objectarq In System.IO.Directory.GetFiles(Txt_diretorio.Text, "*.jpg")
                 If objectarq = "" Or objectarq = Nothing Then
 
                 Else
@@ -417,9 +413,6 @@ Public Class F_Principal
                 Linha.Top = Me.Top + 121
                 Linha.Linha_IMG.X1 = MousePosition.X - Me.Left - 14
                 Linha.Linha_IMG.Y1 = MousePosition.Y - Me.Top - 121
-
-                Dim Angulo_selecionado As Double
-                Angulo_selecionado = CB_Angulo.SelectedIndex / 10
 
             End If
 
@@ -653,7 +646,6 @@ Public Class F_Principal
         End If
         LB_Tempo.Text = Timer2.Interval / 1000
         PB_Atualiza.Value = 0
-        LB_Tempo.Text = Timer2.Interval / 1000
         Label18.Visible = True
 
 
