@@ -9,7 +9,7 @@ Public Class F_Principal
     Dim tempo_r As DateTime = "00:00:00"
 
     ' Event -> Mouse Down (When the mouse is pressed on the form)
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub F_Principal_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
 
         ' Only a left-button press starts a drag.
         If e.Button <> Windows.Forms.MouseButtons.Left Then
@@ -25,7 +25,7 @@ Public Class F_Principal
     End Sub
 
     ' Event -> Mouse Move (Dragging the form with the left button)
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub F_Principal_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then
             Exit Sub
@@ -611,7 +611,7 @@ Public Class F_Principal
     ''' Index 0 ("--Desativa--") leaves Timer2.Interval as it was. Every other index maps its label
     ''' to milliseconds, e.g. "45 Seg" to 45000.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Tempo.SelectedIndexChanged
+    Private Sub CB_Tempo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Tempo.SelectedIndexChanged
 
         If CB_Tempo.SelectedIndex = 1 Then
             Timer2.Interval = 15000
