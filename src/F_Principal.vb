@@ -282,10 +282,10 @@ Public Class F_Principal
             PB_Atualiza.Style = ProgressBarStyle.Marquee
             PB_Atualiza.Visible = True
             Label18.Visible = False
-            Dim objectarq As String
+            Dim arquivo As String
             Dim cont As Integer = 0
-            For Each objectarq In System.IO.Directory.GetFiles(Txt_diretorio.Text, "*.jpg")
-                If objectarq = "" Or objectarq = Nothing Then
+            For Each arquivo In System.IO.Directory.GetFiles(Txt_diretorio.Text, "*.jpg")
+                If arquivo = "" Or arquivo = Nothing Then
 
                 Else
                     cont = cont + 1
@@ -416,113 +416,113 @@ Public Class F_Principal
 
             End If
 
-            Dim casac As String = "N0"
+            Dim casas_decimais As String = "N0"
 
             If ComboBox4.Text = "0" Then
-                casac = "N0"
+                casas_decimais = "N0"
 
             End If
 
             If ComboBox4.Text = "0,0" Then
-                casac = "N1"
+                casas_decimais = "N1"
 
             End If
             If ComboBox4.Text = "0,00" Then
-                casac = "N2"
+                casas_decimais = "N2"
 
             End If
 
             ' The cursor's screen position minus the form position minus (14, 121) gives a pixel
             ' inside Img_Principal. Panel2 sits at (8, 117) and the image sits at (6, 4) inside
-            ' it, and the form has no border. Here y is horizontal and z is vertical.
-            Dim y As Double = (MousePosition.X) - Me.Left - 14
-            Dim z As Double = (MousePosition.Y) - Me.Top - 121
+            ' it, and the form has no border.
+            Dim x As Double = (MousePosition.X) - Me.Left - 14
+            Dim y As Double = (MousePosition.Y) - Me.Top - 121
 
             ' In "0 a 90" both offsets are folded into distances from the centre (135 is half of
             ' the 270-pixel image), so Atan2 gives 0 to 90 measured from the vertical. Example: a
-            ' click at (200, 50) gives y = 65 and z = 85, and Atan2(65, 85) ≈ 37.41.
+            ' click at (200, 50) gives x = 65 and y = 85, and Atan2(65, 85) ≈ 37.41.
             If CB_Angulo.SelectedIndex = 0 Then
 
-                If z > 135.0F Then
-                    z -= 135.0F
-                ElseIf z <= 135.0F Then
-                    z = 135.0F - z
+                If y > 135.0F Then
+                    y -= 135.0F
+                ElseIf y <= 135.0F Then
+                    y = 135.0F - y
                 End If
 
                 If CB_Angulo.Text = "0 a 90" Then
 
 
-                    If y > 135.0F Then
-                        y -= 135.0F
-                    ElseIf y <= 135.0F Then
-                        y = 135.0F - y
+                    If x > 135.0F Then
+                        x -= 135.0F
+                    ElseIf x <= 135.0F Then
+                        x = 135.0F - x
                     End If
                 End If
 
             End If
 
             If Ck_Angle_Inv.Checked = False Then
-                Txt_angulo.Text = (Math.Atan2(y, z) * (180 / Math.PI)).ToString(casac)
+                Txt_angulo.Text = (Math.Atan2(x, y) * (180 / Math.PI)).ToString(casas_decimais)
             End If
             If Ck_Angle_Inv.Checked = True Then
-                Txt_angulo.Text = (Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac)
+                Txt_angulo.Text = (Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais)
             End If
-            ' The raw coordinates are read again because the folding above changed y and z. In "0
+            ' The raw coordinates are read again because the folding above changed x and y. In "0
             ' a 360" the quadrant branches below overwrite the angle just written.
-            y = (MousePosition.X) - Me.Left - 14
-            z = (MousePosition.Y) - Me.Top - 121
+            x = (MousePosition.X) - Me.Left - 14
+            y = (MousePosition.Y) - Me.Top - 121
 
             ' The four branches cover every point, split at the centre (135, 135), and measure
             ' clockwise from straight up. Example: (200, 50) gives 127.41 - 90 = 37.41, (200, 200)
             ' gives 45 + 90 = 135, (70, 200) gives 135 + 90 = 225, and (70, 70) gives (-135 - 180)
             ' * -1 = 315.
             If CB_Angulo.Text = "0 a 360" Then
-                If y > 135.0F And z <= 135.0F Then
+                If x > 135.0F And y <= 135.0F Then
+                    x = 135.0F - x
                     y = 135.0F - y
-                    z = 135.0F - z
                     If Ck_Angle_Inv.Checked = False Then
                         ' VB turns the formatted text back into a number for the subtraction.
-                        ' Rounding to casac therefore happens before the offset, and the stored
-                        ' text uses default number formatting.
-                        Txt_angulo.Text = (Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac) - 90
+                        ' Rounding to casas_decimais therefore happens before the offset, and the
+                        ' stored text uses default number formatting.
+                        Txt_angulo.Text = (Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais) - 90
                     End If
                     If Ck_Angle_Inv.Checked = True Then
                         ' With Inverter, the top-right quadrant reports the angle from the
                         ' horizontal instead: 180 - 127.41 = 52.59, the complement of 37.41.
-                        Txt_angulo.Text = ((Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac) - 180) * -1
+                        Txt_angulo.Text = ((Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais) - 180) * -1
                     End If
                 Else
-                    If y >= 135.0F And z >= 135.0F Then
+                    If x >= 135.0F And y >= 135.0F Then
+                        x = x - 135.0F
                         y = y - 135.0F
-                        z = z - 135.0F
                         If Ck_Angle_Inv.Checked = False Then
-                            Txt_angulo.Text = (Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac) + 90
+                            Txt_angulo.Text = (Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais) + 90
                         End If
                         If Ck_Angle_Inv.Checked = True Then
-                            Txt_angulo.Text = (Math.Atan2(y, z) * (180 / Math.PI)).ToString(casac) + 270
+                            Txt_angulo.Text = (Math.Atan2(x, y) * (180 / Math.PI)).ToString(casas_decimais) + 270
 
                         End If
                     Else
-                        If y < 135.0F And z >= 135.0F Then
+                        If x < 135.0F And y >= 135.0F Then
+                            x = x - 135.0F
                             y = y - 135.0F
-                            z = z - 135.0F
                             If Ck_Angle_Inv.Checked = False Then
-                                Txt_angulo.Text = (Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac) + 90
+                                Txt_angulo.Text = (Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais) + 90
                             End If
                             If Ck_Angle_Inv.Checked = True Then
-                                Txt_angulo.Text = ((Math.Atan2(z, y) * (180 / Math.PI)).ToString(casac) - 270) * -1 + 90
+                                Txt_angulo.Text = ((Math.Atan2(y, x) * (180 / Math.PI)).ToString(casas_decimais) - 270) * -1 + 90
                             End If
                         Else
-                            If y <= 135.0F And z <= 135.0F Then
+                            If x <= 135.0F And y <= 135.0F Then
+                                x = x - 135.0F
                                 y = y - 135.0F
-                                z = z - 135.0F
 
                                 If Ck_Angle_Inv.Checked = False Then
-                                    Txt_angulo.Text = ((Math.Atan2(y, z) * (180 / Math.PI)).ToString(casac) - 180) * -1
+                                    Txt_angulo.Text = ((Math.Atan2(x, y) * (180 / Math.PI)).ToString(casas_decimais) - 180) * -1
 
                                 End If
                                 If Ck_Angle_Inv.Checked = True Then
-                                    Txt_angulo.Text = (Math.Atan2(y, z) * (180 / Math.PI)).ToString(casac) + 270
+                                    Txt_angulo.Text = (Math.Atan2(x, y) * (180 / Math.PI)).ToString(casas_decimais) + 270
                                 End If
                             End If
                         End If
