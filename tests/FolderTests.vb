@@ -1,4 +1,4 @@
-''' <summary>Jobs on the image folder: choose, list, show, adjust, pan, refresh, watch, clear.</summary>
+''' <summary>Tests of the image folder: choose, list, show, adjust, pan, refresh, watch, clear.</summary>
 Public Class FolderTests
     Inherits Ui
 

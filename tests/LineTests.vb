@@ -1,4 +1,4 @@
-''' <summary>Jobs on the picture and its overlay Linha: angles, extra lines, line colours, skin.</summary>
+''' <summary>Tests of the picture and its overlay Linha: angles, extra lines, line colours, skin.</summary>
 Public Class LineTests
     Inherits Ui
 

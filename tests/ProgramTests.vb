@@ -1,4 +1,4 @@
-''' <summary>Jobs of the program as a whole: start, settings, window chrome, tray, chat, free session.</summary>
+''' <summary>Tests of the program as a whole: start, settings, window chrome, tray, chat, free session.</summary>
 Public Class ProgramTests
     Inherits Ui
 
